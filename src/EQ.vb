@@ -1,0 +1,3 @@
+Public Class EQ
+    Inherits Form
+End Class

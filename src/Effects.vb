@@ -1,0 +1,3 @@
+Public Class Effects
+    Inherits Form
+End Class

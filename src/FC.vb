@@ -1,0 +1,3 @@
+Public Class FC
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Othertones
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Reverb
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Scene
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Song
+    Inherits Form
+End Class

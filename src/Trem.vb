@@ -1,0 +1,3 @@
+Public Class Trem
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class keyboard
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class organ
+    Inherits Form
+End Class

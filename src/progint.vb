@@ -1,0 +1,3 @@
+Public Class progint
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class proglib
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class progname
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class syscommon
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class vpiano
+    Inherits Form
+End Class

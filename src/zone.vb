@@ -1,0 +1,3 @@
+Public Class zone
+    Inherits Form
+End Class

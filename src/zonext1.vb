@@ -1,0 +1,3 @@
+Public Class zonext1
+    Inherits Form
+End Class

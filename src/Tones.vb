@@ -5,7 +5,14 @@ Partial Public Class Tones
     Friend WithEvents Label1 As Label
     Friend WithEvents TextBox1 As TextBox
 
-    Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub Tones_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' One grid row per line of Tones.csv; its title line becomes row 0.
+        For Each line In IO.File.ReadAllLines(IO.Path.Combine(My.Application.Info.DirectoryPath, "Tones.csv"))
+            DataGridView1.Rows.Add(line.Split(","c))
+        Next
+    End Sub
+
+    Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
 
         ' Handles rows from index 1 on only; the header (-1) and row 0 are skipped, matching the
@@ -42,7 +49,7 @@ Partial Public Class Tones
         End If
 
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Dim str As String = TextBox1.Text
         ' search through the first seven columns
@@ -64,7 +71,7 @@ Partial Public Class Tones
         Next
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         TextBox1.Text = ""
         For rowidx = 1 To 1441

@@ -43,4 +43,40 @@ Public Class MainWindowTests
                  Assert.Equal(New Point(50, 50), Forms.keyboard.Location)
              End Sub)
     End Sub
+
+    <Fact>
+    Sub SettingsShowsMidiSettingsAgainAtTheOrigin()
+        OnUi(Sub(main)
+                 Forms.FrmMain.Close()
+                 main.SettingsToolStripMenuItem.PerformClick()
+                 Assert.Same(main, Forms.FrmMain.MdiParent)
+                 Assert.True(Forms.FrmMain.Visible)
+                 Assert.Equal(New Point(0, 0), Forms.FrmMain.Location)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Sub SynthsAndWebsiteStartTheirPrograms()
+        ' Programs of the test's own stand in for Blue3, the Midi Player and the browser, each
+        ' writing its name to a log: the first two in the program's folder, the last on PATH.
+        Dim folder = IO.Path.GetDirectoryName(GetType(Global.RD2000.Form1).Assembly.Location)
+        Dim log = IO.Path.Combine(folder, "started.log")
+        IO.File.WriteAllText(log, "")
+        For Each name In {"Blue3.exe", "Midi Recorder.exe", "www.synthstudio.example"}
+            Dim program = IO.Path.Combine(folder, name)
+            IO.File.WriteAllText(program, "#!/bin/sh" & vbLf & "basename ""$0"" >> """ & log & """" & vbLf)
+            Process.Start("chmod", "+x """ & program & """").WaitForExit()
+        Next
+        Environment.SetEnvironmentVariable("PATH", folder & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        OnUi(Sub(main)
+                 main.Blue3ToolStripMenuItem.PerformClick()
+                 main.MidiPlayerToolStripMenuItem.PerformClick()
+                 main.WebsiteToolStripMenuItem.PerformClick()
+             End Sub)
+        For wait = 1 To 50
+            If IO.File.ReadAllLines(log).Length = 3 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal({"Blue3.exe", "Midi Recorder.exe", "www.synthstudio.example"}, IO.File.ReadAllLines(log).OrderBy(Function(l) l))
+    End Sub
 End Class

@@ -1,14 +1,18 @@
 ' Jobs 1-8 of Form1, the MDI main window, driven through its own menu items.
 Public Class MainWindowTests
 
+    Private Shared Sub AssertShownAsChild(main As Form, child As Form, location As Point)
+        Assert.Same(main, child.MdiParent)
+        Assert.True(child.Visible)
+        Assert.Equal(location, child.Location)
+    End Sub
+
     <Fact>
     Sub StartTurnsTheClientBlueAndShowsMidiSettingsAtTheOrigin()
         OnUi(Sub(main)
                  Dim client = main.Controls.OfType(Of MdiClient)().Single()
                  Assert.Equal(Color.Blue, client.BackColor)
-                 Assert.Same(main, Forms.FrmMain.MdiParent)
-                 Assert.True(Forms.FrmMain.Visible)
-                 Assert.Equal(New Point(0, 0), Forms.FrmMain.Location)
+                 AssertShownAsChild(main, Forms.FrmMain, New Point(0, 0))
              End Sub)
     End Sub
 
@@ -38,9 +42,7 @@ Public Class MainWindowTests
     Sub KeyboardOpensAsAChildAt50x50()
         OnUi(Sub(main)
                  main.KeyboardToolStripMenuItem.PerformClick()
-                 Assert.Same(main, Forms.keyboard.MdiParent)
-                 Assert.True(Forms.keyboard.Visible)
-                 Assert.Equal(New Point(50, 50), Forms.keyboard.Location)
+                 AssertShownAsChild(main, Forms.keyboard, New Point(50, 50))
              End Sub)
     End Sub
 
@@ -49,9 +51,7 @@ Public Class MainWindowTests
         OnUi(Sub(main)
                  Forms.FrmMain.Close()
                  main.SettingsToolStripMenuItem.PerformClick()
-                 Assert.Same(main, Forms.FrmMain.MdiParent)
-                 Assert.True(Forms.FrmMain.Visible)
-                 Assert.Equal(New Point(0, 0), Forms.FrmMain.Location)
+                 AssertShownAsChild(main, Forms.FrmMain, New Point(0, 0))
              End Sub)
     End Sub
 

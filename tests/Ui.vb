@@ -1,7 +1,7 @@
 ' Runs each test on a thread of its own, as Windows Forms wants, with a main window shown as
 ' the program shows it, and collects what the MIDI stand-in was sent.
 Module Ui
-    Public ReadOnly MidiLog As String = IO.Path.Combine(IO.Path.GetTempPath(), "rd2000-midi-out.log")
+    Private ReadOnly MidiLog As String = IO.Path.Combine(IO.Path.GetTempPath(), "rd2000-midi-out.log")
 
     Sub OnUi(body As Action(Of Global.RD2000.Form1))
         Dim failure As Exception = Nothing

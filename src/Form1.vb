@@ -255,10 +255,16 @@ L0:
     End Sub
 
     Private Sub Blue3ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Blue3ToolStripMenuItem.Click
+        On Error GoTo L0
         Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "Blue3.exe"))
+        Exit Sub
+L0:     MsgBox("Blue3 not loaded.")
     End Sub
 
     Private Sub MidiPlayerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MidiPlayerToolStripMenuItem.Click
+        On Error GoTo L0
         Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "Midi Recorder.exe"))
+        Exit Sub
+L0:     MsgBox("Midi Recorder not loaded.")
     End Sub
 End Class

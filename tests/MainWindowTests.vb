@@ -1,4 +1,4 @@
-' Jobs 1-8 of Form1, the MDI main window, driven through its own menu items.
+' Form1, the MDI main window, driven through its own menu items.
 Public Class MainWindowTests
 
     Private Shared Sub AssertShownAsChild(main As Form, child As Form, location As Point)

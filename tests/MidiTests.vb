@@ -1,4 +1,4 @@
-' Jobs 6 and 7 and progedit.Sysex: the MIDI output through the winmm stand-in.
+' Midi Settings and progedit.Sysex: the MIDI output through the winmm stand-in.
 Public Class MidiTests
 
     <Fact>

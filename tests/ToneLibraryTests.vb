@@ -1,4 +1,4 @@
-' Jobs 13-15: the Tone Library, reached through Form1's handler for it.
+' The Tone Library, reached through Form1's handler for it.
 Public Class ToneLibraryTests
 
     Private Shared Function OpenTones(main As Global.RD2000.Form1) As Global.RD2000.Tones
